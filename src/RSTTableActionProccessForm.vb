@@ -85,4 +85,35 @@ Partial Public Class RSTTableActionProccessForm
     ''' </summary>
     Private Const cQueryStatment As String = "EXEC sprHandleTableAction ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?"
 
+    Private Sub btnView_Click(sender As Object, e As EventArgs) Handles btnView.Click
+        MnDataGrid1.DataSource = SLDatabase.Query(cQueryStatment, FromCodeTextBox.Value, ToCodeTextBox.Value,
+            FromEditDateDateBox.Value, ToEditDateDateBox.Value, FromEditTimeTimeBox.Value, ToEditTimeTimeBox.Value,
+            FromActionDateDateBox.Value, ToActionDateDateBox.Value, FromActionTimeTimeBox.Value, ToActionTimeTimeBox.Value,
+            FromDurationTimeBox.Value, ToDurationTimeBox.Value, TableLookup.Value, ColorComboBox.Value, clSeLevels.Value,
+            txtAddress.Value, ActionTypeCheckedListBox.Value)
+    End Sub
+
+    Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
+        gReportHeader = New ReportHeader(Text)
+        gReportFooter = New Footer(Now.ToString())
+        CSPrinter.Print(gReportHeader, MnDataGrid1, gReportFooter)
+    End Sub
+
+    Private Sub btnColumns_Click(sender As Object, e As EventArgs) Handles btnColumns.Click
+        MnDataGrid1.ChooseColumns(btnColumns)
+    End Sub
+
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+        Close()
+    End Sub
+
+    ' Shows the selected action's values in a window of its own.
+    Private Sub mnuOpenAction_Click(sender As Object, e As EventArgs)
+        If MnDataGrid1.CurrentRow Is Nothing Then Return
+        Dim window As New MNForm With {.Text = Text}
+        window.Controls.Add(New MNTextBox With {.Multiline = True, .ReadOnly = True, .Dock = DockStyle.Fill, .Text = String.Join(vbCrLf,
+            MnDataGrid1.CurrentRow.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.OwningColumn.Name & ": " & c.FormattedValue.ToString()))})
+        window.Show()
+    End Sub
+
 End Class
