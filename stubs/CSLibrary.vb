@@ -1,5 +1,5 @@
 ' Stand-in for the maker's CSLibrary: a report's header and footer, and the printer, a device that is
-' not here: it writes the page as text to the file that the setting ZENDERIO_PRINTER names.
+' not here: it writes the page as text to zenderio-print.txt in the temporary folder.
 Namespace CSLibrary
 
 Public Class ReportHeader
@@ -19,7 +19,7 @@ Public Class Footer
 End Class
 
 Public Module CSPrinter
-    Public PrintFile As String = If(Environment.GetEnvironmentVariable("ZENDERIO_PRINTER"), IO.Path.GetTempPath() & "zenderio-print.txt")
+    Public ReadOnly PrintFile As String = IO.Path.GetTempPath() & "zenderio-print.txt"
 
     ' The grid's shown columns and rows between the header and the footer.
     Public Sub Print(header As ReportHeader, grid As DataGridView, footer As Footer)

@@ -30,7 +30,7 @@ End Class
 
 Public Module SLDatabase
     Public ConnectionString As String = If(Environment.GetEnvironmentVariable("ZENDERIO_DB"),
-        "Server=127.0.0.1;Port=3306;Database=zenderio;User ID=zenderio;Password=zenderio")
+        "Server=127.0.0.1;Database=zenderio;User ID=zenderio;Password=zenderio")
 
     ' The statement as written, its "?" markers taking the values in order; EXEC becomes CALL.
     Public Function Adapter(sql As String, ParamArray values() As Object) As MySqlDataAdapter
@@ -62,11 +62,7 @@ Public Class SLDataBindingBase
 
     Public Attributes As BindingAttributeEnum
     Public ReadColumnName As String
-    Friend ReadOnly Control As Object
-
-    Public Sub New(control As Control)
-        Me.Control = control
-    End Sub
+    Friend Control As Object
 
     Public WriteOnly Property DataBinder() As SLDataBinder
         Set(value As SLDataBinder)
@@ -84,11 +80,12 @@ Public Class SLDatabaseSideCommitter
     Public InsertStatementLockLevel As DmlLockLevel
 
     ' With no procedure named, the INSERT, UPDATE and DELETE are generated for the queried table.
-    Friend Sub Commit(adapter As MySqlDataAdapter, table As DataTable)
+    Friend Function Commit(adapter As MySqlDataAdapter, table As DataTable) As Long
         Using builder As New MySqlCommandBuilder(adapter)
             adapter.Update(table)
+            Return builder.GetInsertCommand().LastInsertedId
         End Using
-    End Sub
+    End Function
 End Class
 
 ' A navigator bar over the rows of QueryStatment, each shown in the controls bound to it.
@@ -141,11 +138,12 @@ Public Class SLDataBinder
 
     Private Sub Save()
         Dim row = mTable.Rows(mPosition)
+        Dim added = row.RowState = DataRowState.Added
         For Each binding In Bindings.Where(Function(b) b.Attributes <> SLDataBindingBase.BindingAttributeEnum.ReadOnly)
             row(binding.ReadColumnName) = binding.Control.Value
         Next
-        DatabaseSideCommitter.Commit(mAdapter, mTable)
-        Fill(mPosition, row(mTable.PrimaryKey(0)))
+        Dim insertedID = DatabaseSideCommitter.Commit(mAdapter, mTable)
+        Fill(mPosition, If(added, CInt(insertedID), row(mTable.PrimaryKey(0))))
     End Sub
 
     Private Sub Delete()
@@ -160,7 +158,7 @@ Public Class SLComboList
     Inherits ComboBox
     Implements ISupportInitialize
 
-    Public ReadOnly Binding As New SLDataBindingBase(Me)
+    Public ReadOnly Binding As New SLDataBindingBase With {.Control = Me}
     Private ReadOnly mTable As String
 
     Public Sub New(table As String)

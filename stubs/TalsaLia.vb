@@ -21,7 +21,7 @@ End Class
 Public Class NorbeTra
     Inherits MNCommonLibrary.MNTextBox
 
-    Public ReadOnly Binding As New SharedLibrary.SLDataBindingBase(Me)
+    Public ReadOnly Binding As New SharedLibrary.SLDataBindingBase With {.Control = Me}
 End Class
 
 Public Class BrideTix

@@ -36,6 +36,7 @@ Public Class RSTMobileDeviceTests
     End Sub
 
     <Test> Public Sub NewDeviceGetsTheNextCode()
+        Press("Delete") ' leaves the IDs with a gap
         Press("New")
         mForm.txtNameA.Text = "جديد"
         mForm.cboUser.Value = 2
