@@ -1,7 +1,7 @@
 Partial Class RSTTableActionProccessForm
     Inherits MNCommonLibrary.MNForm
 
-#Region "#Region Windows Form Designer generated code "
+#Region " Windows Form Designer generated code "
 
     Public Sub New()
         InitializeComponent()
