@@ -42,7 +42,8 @@ Public Class RSTMobileDeviceTests
         mForm.cboUser.Value = 2
         Press("Save")
         Assert.AreEqual("11", mForm.txtCode.Text)
-        Assert.AreEqual({"جديد", 2}, {Stored("11")(0)("NameA"), Stored("11")(0)("SeUsers_ID")})
+        Dim row = Stored("11")(0)
+        Assert.AreEqual({"جديد", 2}, {row("NameA"), row("SeUsers_ID")})
     End Sub
 
     <Test> Public Sub EditIsSavedButNotTheReadOnlyCode()
